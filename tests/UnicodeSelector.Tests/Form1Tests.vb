@@ -5,6 +5,13 @@ Imports Xunit
 ''' </summary>
 Public Class Form1Tests
 
+    ''' <summary>A new main window, shown, so that its Load has run.</summary>
+    Private Shared Function Shown() As Form1
+        Dim f As New Form1()
+        f.Show()
+        Return f
+    End Function
+
     Private Shared Function Ctl(f As Form, name As String) As Object
         Return f.Controls(name)
     End Function
@@ -43,8 +50,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub StartShowsBasicLatinTheFontsAndTheClipboardText()
         Clipboard.SetText("before start")
-        Using f As New Form1()
-            f.Show()
+        Using f As Form1 = Shown()
             Assert.Equal("0000 - 00FF :  Basic Latin", Ctl(f, "ComboBox1").Text)
             Dim fonts As ComboBox = Ctl(f, "ComboBox2")
             Assert.Equal(New Text.InstalledFontCollection().Families.Length, fonts.Items.Count)
@@ -56,8 +62,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ChoosingABlockDrawsItsRowsAndNoMore()
-        Using f As New Form1()
-            f.Show()
+        Using f As Form1 = Shown()
             ChooseBlock(f, "0500 - 052F")
             Dim b As Bitmap = Grid(f)
             Assert.True(Inked(b, 80, 120))
@@ -67,8 +72,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ChoosingAFontDrawsTheGridAgainInIt()
-        Using f As New Form1()
-            f.Show()
+        Using f As Form1 = Shown()
             Dim fonts As ComboBox = Ctl(f, "ComboBox2")
             Dim box As Control = Ctl(f, "PictureBox1")
             fonts.SelectedIndex = fonts.FindStringExact("DejaVu Sans")
@@ -86,8 +90,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub HoverShowsTheCodeUnderThePointerAndLeavingHidesIt()
-        Using f As New Form1()
-            f.Show()
+        Using f As Form1 = Shown()
             ChooseBlock(f, "0370 - 03FF")
             Dim box As Control = Ctl(f, "PictureBox1")
             Raise(box, "OnMouseEnter", EventArgs.Empty)
@@ -104,8 +107,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ClickingACellInsertsItsCharacterAtTheCaret()
-        Using f As New Form1()
-            f.Show()
+        Using f As Form1 = Shown()
             Dim text As TextBox = Ctl(f, "TextBox1")
             text.Text = "ab"
             text.SelectionStart = 1
@@ -119,8 +121,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub TheClipboardFollowsTheTextBox()
-        Using f As New Form1()
-            f.Show()
+        Using f As Form1 = Shown()
             Dim text As TextBox = Ctl(f, "TextBox1")
             text.Text = "typed"
             Assert.Equal("typed", Clipboard.GetText())
@@ -131,8 +132,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ClearButtonEmptiesTheTextBoxAndTheClipboard()
-        Using f As New Form1()
-            f.Show()
+        Using f As Form1 = Shown()
             Ctl(f, "TextBox1").Text = "to clear"
             Ctl(f, "Button1").PerformClick()
             Assert.Equal("", Ctl(f, "TextBox1").Text)
