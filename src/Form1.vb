@@ -104,6 +104,7 @@ Public Class Form1
                 e.Graphics.DrawString(ChrW(c), f, Brushes.Black, x * d, y * d)
             Next
         Next
+        f.Dispose()
     End Sub
 
 

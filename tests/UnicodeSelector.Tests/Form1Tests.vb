@@ -67,6 +67,13 @@ Public Class Form1Tests
             Dim b As Bitmap = Grid(f)
             Assert.True(Inked(b, 80, 120))
             Assert.False(Inked(b, 125, b.Height))
+            ' The grid's last cell holds each block's last code, or nothing past a shorter block.
+            Raise(Ctl(f, "PictureBox1"), "OnMouseEnter", EventArgs.Empty)
+            For Each block As String In Ctl(f, "ComboBox1").Items
+                ChooseBlock(f, block)
+                MoveTo(f, 625, 625)
+                Assert.Contains(Convert.ToInt32(Application.OpenForms("Form2").Controls("Label1").Text.Substring(1), 16), {0, Convert.ToInt32(block.Substring(7, 4), 16)})
+            Next
         End Using
     End Sub
 
