@@ -69,10 +69,11 @@ Public Class Form1Tests
             Assert.False(Inked(b, 125, b.Height))
             ' The grid's last cell holds each block's last code, or nothing past a shorter block.
             Raise(Ctl(f, "PictureBox1"), "OnMouseEnter", EventArgs.Empty)
+            Dim code As Control = Application.OpenForms("Form2").Controls("Label1")
             For Each block As String In Ctl(f, "ComboBox1").Items
                 ChooseBlock(f, block)
                 MoveTo(f, 625, 625)
-                Assert.Contains(Convert.ToInt32(Application.OpenForms("Form2").Controls("Label1").Text.Substring(1), 16), {0, Convert.ToInt32(block.Substring(7, 4), 16)})
+                Assert.Contains(Convert.ToInt32(code.Text.Substring(1), 16), {0, Convert.ToInt32(block.Substring(7, 4), 16)})
             Next
         End Using
     End Sub
