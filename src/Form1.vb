@@ -78,7 +78,7 @@ Public Class Form1
         ' The code is first plus row times 16 plus column, and \ binds tighter than <<. With
         ' first=&H370, e.X=85 and e.Y=130, that is row 3, column 2, code &H3A2.
         charactercode = first + (e.Y \ d << 4) + e.X \ d
-        Form2.Location = e.Location + CType(Me.Location, Size) + CType(New Point(30, 90), Size)
+        Form2.Location = e.Location + CType(Me.Location, Size) + New Size(30, 90)
         ' Positions past the block end show and insert code 0.
         If charactercode > last Then charactercode = 0
         Form2.Label1.Text = "H" + Hex(charactercode)
